@@ -15,13 +15,14 @@ Public MustInherit Class FormTest
         Form.cmdInit.PerformClick()
     End Sub
 
-    ' Runs the form's messages, timer ticks included, until Done or ten seconds have passed.
+    ' Runs the form's messages, timer ticks included, until Done; fails if ten seconds pass first.
     Protected Sub Pump(ByVal Done As Func(Of Boolean))
         Dim until As Date = Now.AddSeconds(10)
         Do Until Done() Or Now > until
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
+        Assert.True(Done())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -101,7 +101,6 @@ Public Class SerialTests
         Assert.False(Form.txtCount.Visible)
         Dim count As String = Form.txtCount.Text
         Pump(Function() Form.LpCount = 0)
-        Assert.Equal(0, Form.LpCount)
         Assert.Equal(count, Form.txtCount.Text)
     End Sub
 
@@ -123,6 +122,5 @@ Public Class SerialTests
         Form.cmdCmdtstoff.PerformClick()
         Assert.False(Form.txtCount.Visible)
         Pump(Function() Form.LpCount = 0)
-        Assert.Equal(0, Form.LpCount)
     End Sub
 End Class

@@ -176,10 +176,10 @@ Friend Class frmMain
                 ' DoEvents lets clicks and Timer1_Tick run inside this loop, so a timer tick can
                 ' start another send and read before this read finishes.
                 Application.DoEvents()
-                ' ReadLine waits up to ReadTimeout (500 ms, set in cmdInit_Click) for a line. If
-                ' none arrives it throws, and the catch below reports it.
+                ' ReadExisting takes what has arrived, line endings included, without waiting for
+                ' a whole line, so a prompt with no line ending is read too.
                 If MSComm1.BytesToRead Then
-                    tmpStr = tmpStr & MSComm1.ReadLine
+                    tmpStr = tmpStr & MSComm1.ReadExisting
                 End If
 
                 j = j + 1
@@ -188,7 +188,7 @@ Friend Class frmMain
             If ckPrompt.Checked = True Then
                 Do
                     If MSComm1.BytesToRead Then
-                        tmpStr = tmpStr & MSComm1.ReadLine()
+                        tmpStr = tmpStr & MSComm1.ReadExisting()
                     End If
 
                     j = j + 1

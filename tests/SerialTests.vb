@@ -29,7 +29,7 @@ Public Class SerialTests
         Form.ckDispAll.Checked = True
         Form.ckByteCnt.Checked = True
         Send("*stb?")
-        Assert.Equal("0" & vbCr & ">" & vbCr & vbCrLf & "Count = 4", Form.txtResults.Text)
+        Assert.Equal("0" & vbCrLf & ">" & vbCrLf & "Count = 4", Form.txtResults.Text)
     End Sub
 
     <Fact> Public Sub CarriageReturnAloneEndsTheCommand()
@@ -70,11 +70,14 @@ Public Class SerialTests
 
     <Fact> Public Sub RstAndClsGoThroughSendAndReadOnlyWhenRequired()
         Initialize()
-        Form.cmdRST.PerformClick()
-        Assert.Equal("Sent *RST", Form.txtResults.Text)
+        ' The prompt that the unread *RST leaves is still on its way when the next command goes out,
+        ' so the read comes first.
         Form.ckRead.Checked = True
         Form.cmdCLS.PerformClick()
         Assert.Equal(">", Form.txtResults.Text)
+        Form.ckRead.Checked = False
+        Form.cmdRST.PerformClick()
+        Assert.Equal("Sent *RST", Form.txtResults.Text)
     End Sub
 
     <Fact> Public Sub ControlCharactersTurnTheEchoOnAndOff()

@@ -2,12 +2,12 @@
 ' standard input and output; with-device.sh links those to a pseudo-terminal. Chr(5) turns echo on
 ' and Chr(6) turns it off. CR or LF ends a command line; an empty line is ignored. Each line is
 ' echoed while echo is on, a query (a line ending in "?") is answered, and the ready-for-next-message
-' prompt ">" follows. Every line sent ends in CR LF.
+' prompt ">" follows with no line ending. Every other line sent ends in CR LF.
 Module SerialDevice
     Private Output As System.IO.Stream = Console.OpenStandardOutput()
 
-    Private Sub SendLine(ByVal Text As String)
-        Dim bytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Text & vbCrLf)
+    Private Sub Send(ByVal Text As String)
+        Dim bytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Text)
         Output.Write(bytes, 0, bytes.Length)
         Output.Flush()
     End Sub
@@ -24,11 +24,11 @@ Module SerialDevice
                 echo = False
             ElseIf b = 13 Or b = 10 Then
                 If line <> "" Then
-                    If echo Then SendLine(line)
+                    If echo Then Send(line & vbCrLf)
                     If line.EndsWith("?") Then
-                        SendLine(If(UCase(line) = "*IDN?", "Fabrikam,Serial Keyboard stand-in,0,1.0", "0"))
+                        Send(If(UCase(line) = "*IDN?", "Fabrikam,Serial Keyboard stand-in,0,1.0", "0") & vbCrLf)
                     End If
-                    SendLine(">")
+                    Send(">")
                     line = ""
                 End If
             Else

@@ -26,7 +26,7 @@ Friend Class frmMain
         Try
             Dim t As Double
             t = Microsoft.VisualBasic.DateAndTime.Timer
-            Do Until Microsoft.VisualBasic.DateAndTime.Timer >= t + delaytime
+            Do Until Microsoft.VisualBasic.DateAndTime.Timer >= t + delaytime Or Microsoft.VisualBasic.DateAndTime.Timer < t
             Loop
         Catch ex As Exception
             MsgBox("Error =" & ex.Message)
@@ -68,7 +68,8 @@ Friend Class frmMain
     Private Sub cmdCmdtstoff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCmdtstoff.Click
 
         Try
-            CMDloopFlg = LpCount = 0
+            CMDloopFlg = 0
+            LpCount = 0
 
             txtCount.Visible = False
             lblCount.Visible = False
@@ -138,7 +139,8 @@ Friend Class frmMain
     Private Sub cmdIDNtstoff_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIDNtstoff.Click
 
         Try
-            IDNTestFlg = LpCount = 0
+            IDNTestFlg = 0
+            LpCount = 0
 
             txtCount.Visible = False
             lblCount.Visible = False
@@ -173,8 +175,8 @@ Friend Class frmMain
 
 
             Do
-                ' DoEvents lets clicks and Timer1_Tick run inside this loop, so a timer tick can
-                ' start another send and read before this read finishes.
+                ' DoEvents lets clicks run inside this loop. Timer1_Tick stops the timer while it
+                ' sends, so no tick starts another send and read before this read finishes.
                 Application.DoEvents()
                 ' ReadExisting takes what has arrived, line endings included, without waiting for
                 ' a whole line, so a prompt with no line ending is read too.
@@ -270,8 +272,8 @@ Friend Class frmMain
         ' write to the serial port
         Try
 
-            LastOutStr = combCmd.Text
-            OutStr = combCmd.Text
+            If Len(combCmd.Text) > 0 Then LastOutStr = combCmd.Text
+            OutStr = LastOutStr
             txtResults.Text = "Sent " & OutStr
 
             ' CR is added before LF, so checking both boxes gives a CR LF ending.
@@ -341,6 +343,8 @@ Friend Class frmMain
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
 
         Try
+            ' Stopped until this tick's send and read end, since cmdRead_Click runs DoEvents.
+            Timer1.Stop()
             ' If both loop flags are set, the IDN loop wins and the command loop is skipped.
             If CMDloopFlg = 0 And IDNTestFlg = 0 Then
                 txtCount.Visible = False
@@ -371,6 +375,8 @@ Friend Class frmMain
 
         Catch ex As Exception
             MsgBox("Error =" & ex.Message)
+        Finally
+            Timer1.Start()
         End Try
     End Sub
 

@@ -280,7 +280,7 @@ Friend Class frmMain
             If ckCR.CheckState = 1 Then OutStr = OutStr & vbCr
             If ckLF.CheckState = 1 Then OutStr = OutStr & vbLf
 
-            MSComm1.Write(String.Format("{0}", OutStr.ToString))
+            MSComm1.Write(OutStr)
 
         Catch ex As Exception
             MsgBox("write error=" & ex.Message)

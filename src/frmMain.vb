@@ -167,10 +167,10 @@ Friend Class frmMain
             j = 0
             txtError.Visible = False
 
-            If ckLF.CheckState = 1 Then
-                delim = Chr(10) ' make sure there is a delimiter
-            ElseIf ckCR.CheckState = 1 Then
-                delim = Chr(13)
+            If ckLF.CheckState = CheckState.Checked Then
+                delim = vbLf ' make sure there is a delimiter
+            ElseIf ckCR.CheckState = CheckState.Checked Then
+                delim = vbCr
             End If
 
 
@@ -211,7 +211,7 @@ Friend Class frmMain
 
                 ' With Display All off, the reply is cut at the first CR, or at the first LF if
                 ' there is no CR. For example, "ABC" followed by CR LF becomes "ABC".
-                If ckDispAll.CheckState = 0 Then
+                If ckDispAll.CheckState = CheckState.Unchecked Then
                     If InStr(tmpStr, vbCr) Then
                         tmpStr = Microsoft.VisualBasic.Left(tmpStr, InStr(tmpStr, vbCr) - 1)
                     ElseIf InStr(tmpStr, vbLf) Then
@@ -220,7 +220,7 @@ Friend Class frmMain
                 End If
 
                 txtResults.Text = tmpStr
-                If ckByteCnt.CheckState = 1 Then
+                If ckByteCnt.CheckState = CheckState.Checked Then
                     ' The count is taken after that cut, so it covers only the characters shown.
                     txtResults.Text = txtResults.Text & NL & "Count = " & Len(tmpStr)
                 End If
@@ -277,8 +277,8 @@ Friend Class frmMain
             txtResults.Text = "Sent " & OutStr
 
             ' CR is added before LF, so checking both boxes gives a CR LF ending.
-            If ckCR.CheckState = 1 Then OutStr = OutStr & vbCr
-            If ckLF.CheckState = 1 Then OutStr = OutStr & vbLf
+            If ckCR.CheckState = CheckState.Checked Then OutStr = OutStr & vbCr
+            If ckLF.CheckState = CheckState.Checked Then OutStr = OutStr & vbLf
 
             MSComm1.Write(OutStr)
 
@@ -291,7 +291,7 @@ Friend Class frmMain
 
             ' Auto Query reads back only when the sent text contains "?". Read Req'd reads back
             ' after every send.
-            If (ckAuto.CheckState = 1 And InStr(OutStr, "?") <> 0) Or ckRead.CheckState = 1 Then
+            If (ckAuto.CheckState = CheckState.Checked And InStr(OutStr, "?") <> 0) Or ckRead.CheckState = CheckState.Checked Then
                 cmdRead_Click(cmdRead, New System.EventArgs())
             End If
         Catch ex As Exception 'error
@@ -419,7 +419,7 @@ Friend Class frmMain
     Private Sub combCmd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles combCmd.KeyPress
         Try
             ' Pressing Enter in the command box sends the command, the same as clicking Send.
-            If e.KeyChar = ChrW(13) Then
+            If e.KeyChar = vbCr Then
                 'Send_Command
                 cmdSend_Click(cmdSend, New System.EventArgs())
             End If

@@ -403,7 +403,6 @@ Friend Class frmMain
             cmdRST.Enabled = True
             cmdE.Enabled = True
             cmdF.Enabled = True
-            cmdRST.Enabled = True
             cmdCLS.Enabled = True
             cmdSend.Enabled = True
             cmdIDNTst.Enabled = True
